@@ -1,5 +1,3 @@
-Imports ALICE設定
-
 ''' <summary>
 ''' The jobs of the settings utility, through its own main_window.
 ''' </summary>

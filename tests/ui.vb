@@ -60,6 +60,34 @@ Module ui
     End Function
 
     ''' <summary>
+    ''' What the steps print, where the speech stand-in prints each phrase it says.
+    ''' </summary>
+    Function spoken(ByVal steps As Action) As String
+        Dim said As New StringWriter()
+        Dim console_out = Console.Out
+        Console.SetOut(said)
+        Try
+            steps()
+        Finally
+            Console.SetOut(console_out)
+        End Try
+        Return said.ToString()
+    End Function
+
+    ''' <summary>
+    ''' Where the top-level X window with this name stands: its place from the front (0 in front),
+    ''' its size and position, and whether it is shown.
+    ''' </summary>
+    Function x_window(ByVal name As String) As (place As Integer, geometry As String, shown As Boolean)
+        Dim children = Process.Start(New ProcessStartInfo("xwininfo", "-root -children") With {.UseShellExecute = False, .RedirectStandardOutput = True}).StandardOutput.ReadToEnd().Split(ControlChars.Lf).Where(Function(line) line.StartsWith("     0x")).ToList()
+        Dim place = children.FindIndex(Function(line) line.Contains("""" & name & """:"))
+        If place < 0 Then Return (place, "", False)
+        Dim found = Text.RegularExpressions.Regex.Match(children(place), "(0x[0-9a-f]+) .*  (\d+x\d+\+-?\d+\+-?\d+)  ")
+        Dim state = Process.Start(New ProcessStartInfo("xwininfo", "-id " & found.Groups(1).Value) With {.UseShellExecute = False, .RedirectStandardOutput = True}).StandardOutput.ReadToEnd()
+        Return (place, found.Groups(2).Value, state.Contains("IsViewable"))
+    End Function
+
+    ''' <summary>
     ''' Makes a new alice folder holding setting.txt and voice.txt and makes it the current folder,
     ''' as a start from the alice folder does; returns the folder.
     ''' </summary>

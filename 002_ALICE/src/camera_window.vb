@@ -14,7 +14,7 @@ Public Class camera_window
             Else
                 ' Drops topmost and sizes it to 800x430 at y=50, ending at the 480-pixel form
                 ' bottom, before hiding it.
-                SetWindowPos(aux2hndl, HWND_NOTOPMOST, 0, 50, 800, 430, SWP_SHOWWINDOW)
+                SetWindowPos(aux2hndl, kaijyo, 0, 50, 800, 430, pos_mode)
                 ShowWindow(aux2hndl, 0)
             End If
             main_menu.Visible = True
@@ -26,7 +26,7 @@ Public Class camera_window
                 Exit Sub
             Else
                 aux2hndl = FindWindow(Nothing, aux2_cap)
-                SetWindowPos(aux2hndl, HWND_NOTOPMOST, 0, 50, 800, 430, SWP_SHOWWINDOW)
+                SetWindowPos(aux2hndl, kaijyo, 0, 50, 800, 430, pos_mode)
                 ShowWindow(aux2hndl, 0)
             End If
             main_menu.Visible = True

@@ -20,7 +20,7 @@ Public Class internet_browser
                 Exit Sub
             Else
                 ' Bottom edge 50+430=480 matches the form height; ShowWindow with 0 then hides it.
-                SetWindowPos(nethndl, HWND_NOTOPMOST, 0, 50, 800, 430, SWP_SHOWWINDOW)
+                SetWindowPos(nethndl, kaijyo, 0, 50, 800, 430, pos_mode)
                 ShowWindow(nethndl, 0)
             End If
             main_menu.Visible = True
@@ -35,7 +35,7 @@ Public Class internet_browser
             Else
 
 
-                SetWindowPos(nethndl, HWND_NOTOPMOST, 0, 50, 800, 430, SWP_SHOWWINDOW)
+                SetWindowPos(nethndl, kaijyo, 0, 50, 800, 430, pos_mode)
                 ShowWindow(nethndl, 0)
             End If
             main_menu.Visible = True

@@ -135,7 +135,7 @@ Module settings_data
     ''' ANSI variant. It returns 0 when no top-level window matches, and a Nothing argument matches
     ''' any class or caption.
     ''' </summary>
-    Declare Function FindWindow Lib "user32" Alias "FindWindowA" (ByVal lpClassName As String, ByVal lpWindowName As String) As Integer
+    Declare Function FindWindow Lib "user32" Alias "FindWindowA" (<MarshalAs(UnmanagedType.LPStr)> ByVal lpClassName As String, <MarshalAs(UnmanagedType.LPStr)> ByVal lpWindowName As String) As Integer
     Declare Function SetWindowPos Lib "user32" (ByVal hwnd As Integer, ByVal hWndInsertAfter As Integer, ByVal X As Integer, ByVal Y As Integer, ByVal cx As Integer, ByVal cy As Integer, ByVal wFlags As Integer) As Integer
     Declare Function CloseWindow Lib "USER32" (ByVal hWnd As Integer) As Integer
     Declare Function ShowWindow Lib "user32" (ByVal hwindow As Integer, ByVal cmdshow As Integer) As Integer
@@ -149,5 +149,13 @@ Module settings_data
     Public Const all_most_top As Short = (-1)
     Public Const all_top As Short = 0
     Public Const kaijyo As Short = (-2)
+
+    ''' <summary>
+    ''' keybd_event's virtual keys up, down and tab, and its key-release flag.
+    ''' </summary>
+    Public Const VK_UP As Byte = &H26
+    Public Const VK_DOWN As Byte = &H28
+    Public Const VK_TAB As Byte = &H9
+    Public Const KEYEVENTF_KEYUP As Integer = &H2
 
 End Module
