@@ -7,7 +7,8 @@ Module ui
     Private invoker As Form
 
     ''' <summary>
-    ''' Runs the steps on the UI thread that every test shares, as WinForms wants.
+    ''' Runs the steps on the UI thread that every test shares, as WinForms wants; what they throw is
+    ''' thrown here.
     ''' </summary>
     Sub run(ByVal steps As Action)
         If invoker Is Nothing Then
@@ -23,7 +24,15 @@ Module ui
             loop_thread.Start()
             ready.WaitOne()
         End If
-        invoker.Invoke(steps)
+        Dim failure As Exception = Nothing
+        invoker.Invoke(Sub()
+                           Try
+                               steps()
+                           Catch thrown As Exception
+                               failure = thrown
+                           End Try
+                       End Sub)
+        If failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
     End Sub
 
     ''' <summary>
@@ -129,9 +138,19 @@ Module ui
         Dim tree As New ProcessStartInfo("xwininfo", "-root -tree") With {.UseShellExecute = False, .RedirectStandardOutput = True}
         Dim found = Text.RegularExpressions.Regex.Match(Process.Start(tree).StandardOutput.ReadToEnd(), """" & name & """: \(.*\)  (\d+)x(\d+)\+-?\d+\+-?\d+  \+(-?\d+)\+(-?\d+)")
         If Not found.Success Then Return False
-        Dim x = CInt(found.Groups(3).Value) + CInt(found.Groups(1).Value) \ 2
-        Dim y = CInt(found.Groups(4).Value) + CInt(found.Groups(2).Value) \ 2
-        Process.Start("xdotool", "mousemove " & x & " " & y & " click 1").WaitForExit()
+        click_at(CInt(found.Groups(3).Value) + CInt(found.Groups(1).Value) \ 2, CInt(found.Groups(4).Value) + CInt(found.Groups(2).Value) \ 2)
         Return True
     End Function
+
+    ''' <summary>
+    ''' Touches the middle of a control on the screen, as a finger or a mouse does.
+    ''' </summary>
+    Sub touch(ByVal control As Control)
+        Dim middle = control.PointToScreen(New Drawing.Point(control.Width \ 2, control.Height \ 2))
+        click_at(middle.X, middle.Y)
+    End Sub
+
+    Private Sub click_at(ByVal x As Integer, ByVal y As Integer)
+        Process.Start("xdotool", "mousemove " & x & " " & y & " sleep 0.2 click 1").WaitForExit()
+    End Sub
 End Module
