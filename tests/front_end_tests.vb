@@ -13,12 +13,6 @@ Public Class front_end_tests
         "/usr/bin/xcalc", "", "2000", "Calculator", "1",
         "", "", "0", "1"}
 
-    Private Shared ReadOnly Property forms As Global.ALICE.My.MyProject.MyForms
-        Get
-            Return Global.ALICE.My.MyProject.Forms
-        End Get
-    End Property
-
     ''' <summary>
     ''' Runs the steps on a new main menu, as the program shows it, and ends the programs it started.
     ''' </summary>
@@ -34,9 +28,7 @@ Public Class front_end_tests
                         Catch never_started As InvalidOperationException
                         End Try
                     Next
-                    For Each open_form In Application.OpenForms.OfType(Of Form)().Where(Function(f) f.GetType().Assembly Is GetType(main_menu).Assembly).ToList()
-                        open_form.Dispose()
-                    Next
+                    close_front_end()
                 End Try
             End Sub)
     End Sub

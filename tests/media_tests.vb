@@ -5,12 +5,6 @@
 <Collection("desktop")>
 Public Class media_tests
 
-    Private Shared ReadOnly Property forms As Global.ALICE.My.MyProject.MyForms
-        Get
-            Return Global.ALICE.My.MyProject.Forms
-        End Get
-    End Property
-
     ''' <summary>
     ''' Writes a silent 8 kHz mono WAV file of the length given.
     ''' </summary>
@@ -54,9 +48,7 @@ Public Class media_tests
                     forms.main_menu.player_btn.PerformClick()
                     steps(folder)
                 Finally
-                    For Each open_form In Application.OpenForms.OfType(Of Form)().Where(Function(f) f.GetType().Assembly Is GetType(main_menu).Assembly).ToList()
-                        open_form.Dispose()
-                    Next
+                    close_front_end()
                     settings_data.fil_file = Nothing
                     settings_data.player_filename = Nothing
                 End Try

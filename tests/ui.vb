@@ -97,6 +97,24 @@ Module ui
     End Function
 
     ''' <summary>
+    ''' The front end's forms, each the one instance that the program itself shows.
+    ''' </summary>
+    ReadOnly Property forms As Global.ALICE.My.MyProject.MyForms
+        Get
+            Return Global.ALICE.My.MyProject.Forms
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' Closes every form of the front end, so that the next test starts it anew.
+    ''' </summary>
+    Sub close_front_end()
+        For Each open_form In Application.OpenForms.OfType(Of Form)().Where(Function(f) f.GetType().Assembly Is GetType(main_menu).Assembly).ToList()
+            open_form.Dispose()
+        Next
+    End Sub
+
+    ''' <summary>
     ''' Makes a new alice folder holding setting.txt and voice.txt and makes it the current folder,
     ''' as a start from the alice folder does; returns the folder.
     ''' </summary>
