@@ -104,7 +104,7 @@ Public Class main_menu
     Private Sub show_program(ByVal program_form As Form, ByVal hndl As Integer)
         program_form.Visible = True
         Me.Visible = False
-                SetWindowPos(hndl, all_most_top, 0, 50, 800, 430, pos_mode)
+        SetWindowPos(hndl, all_most_top, 0, 50, 800, 430, pos_mode)
     End Sub
 
     ''' <summary>
