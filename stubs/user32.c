@@ -102,7 +102,7 @@ void keybd_event(unsigned char key, unsigned char scan, int flags, int extra)
     XSync(d, False);
 }
 
-void Sleep(long milliseconds)
+void Sleep(unsigned int milliseconds)
 {
     usleep(milliseconds * 1000);
 }

@@ -52,11 +52,11 @@ Public Class media_browser
             ' was made.
             mp3_dir = video_filelistbox.Path
             player_play_file = mp3_dir & "\" & player_filename
-            media_player.player.URL = player_play_file
             ' An empty FileName means nothing is selected, so the browser stays open.
             If player_filename = "" Then
                 media_player.player_timer.Enabled = True
             Else
+                media_player.player.URL = player_play_file
                 Me.Visible = False
                 media_player.Visible = True
                 media_player.player.Ctlcontrols.play()
@@ -67,10 +67,10 @@ Public Class media_browser
             player_filename = video_filelistbox.FileName
             video_dir = video_filelistbox.Path
             player_play_file = video_dir & "\" & player_filename
-            media_player.player.URL = player_play_file
             If player_filename = "" Then
                 media_player.player_timer.Enabled = True
             Else
+                media_player.player.URL = player_play_file
                 Me.Visible = False
                 media_player.Visible = True
                 media_player.player.Ctlcontrols.play()

@@ -139,7 +139,7 @@ Module settings_data
     Declare Function SetWindowPos Lib "user32" (ByVal hwnd As Integer, ByVal hWndInsertAfter As Integer, ByVal X As Integer, ByVal Y As Integer, ByVal cx As Integer, ByVal cy As Integer, ByVal wFlags As Integer) As Integer
     Declare Function CloseWindow Lib "USER32" (ByVal hWnd As Integer) As Integer
     Declare Function ShowWindow Lib "user32" (ByVal hwindow As Integer, ByVal cmdshow As Integer) As Integer
-    Public Declare Sub Sleep Lib "kernel32" (ByVal dwMilliseconds As Long)
+    Public Declare Sub Sleep Lib "kernel32" (ByVal dwMilliseconds As Integer)
 
     ''' <summary>
     ''' &amp;H40 is SetWindowPos's show-window flag. -1, 0 and -2 are its topmost, top and
