@@ -13,7 +13,7 @@ Public Class mail_window
             Else
                 ' Position 0,50 at 800 by 430 covers the 800 by 480 area below a 50-pixel top
                 ' strip.
-                settings_data.SetWindowPos(settings_data.mailhndl, -2, 0, 50, 800, 430, 64)
+                settings_data.SetWindowPos(settings_data.mailhndl, settings_data.kaijyo, 0, 50, 800, 430, settings_data.pos_mode)
                 settings_data.ShowWindow(settings_data.mailhndl, 0)
                 main_menu.Visible = True
                 Me.Visible = False
@@ -24,7 +24,7 @@ Public Class mail_window
                 main_menu.Visible = True
                 Me.Visible = False
             Else
-                settings_data.SetWindowPos(settings_data.mailhndl, -2, 0, 50, 800, 430, 64)
+                settings_data.SetWindowPos(settings_data.mailhndl, settings_data.kaijyo, 0, 50, 800, 430, settings_data.pos_mode)
                 settings_data.ShowWindow(settings_data.mailhndl, 0)
                 main_menu.Visible = True
                 Me.Visible = False

@@ -13,7 +13,7 @@ Public Class tv_window
             Else
                 ' Places the window at 0,50, sized 800x430, filling the 800x480 screen below its
                 ' top 50-pixel strip.
-                SetWindowPos(aux1hndl, (-2), 0, 50, 800, 430, 64)
+                SetWindowPos(aux1hndl, kaijyo, 0, 50, 800, 430, pos_mode)
                 ShowWindow(aux1hndl, 0)
                 main_menu.Visible = True
                 Me.Visible = False
@@ -24,7 +24,7 @@ Public Class tv_window
                 main_menu.Visible = True
                 Me.Visible = False
             Else
-                SetWindowPos(aux1hndl, (-2), 0, 50, 800, 430, 64)
+                SetWindowPos(aux1hndl, kaijyo, 0, 50, 800, 430, pos_mode)
                 ShowWindow(aux1hndl, 0)
                 main_menu.Visible = True
                 Me.Visible = False
