@@ -65,19 +65,11 @@ Public Class media_player
 
     Private Sub video_timer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles player_timer.Tick
 
-        Dim tit_str As String
-        Dim time_str As String
-        Dim now_str As String
-
         ' The length goes to play_time_box and the position to next_time_box. The layout puts the
         ' position on the left and the length on the right.
-        tit_str = player.currentMedia.name
-        time_str = player.currentMedia.durationString
-        now_str = player.Ctlcontrols.currentPositionString
-
-        play_title.Text = tit_str
-        play_time_box.Text = time_str
-        next_time_box.Text = now_str
+        play_title.Text = player.currentMedia.name
+        play_time_box.Text = player.currentMedia.durationString
+        next_time_box.Text = player.Ctlcontrols.currentPositionString
 
     End Sub
 
