@@ -1,6 +1,6 @@
 Public Class media_browser
 
-    Private Sub video_browser_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub media_browser_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' fil_file selects the folder shown: 0 for the music folder, 1 for the video folder. The
         ' music folder opens on playlists, not on mp3 files.

@@ -4,7 +4,7 @@
 ''' </summary>
 Public Class media_player
 
-    Private Sub video_player_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub media_player_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
 
     End Sub
@@ -63,7 +63,7 @@ Public Class media_player
 
     End Sub
 
-    Private Sub video_timer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles player_timer.Tick
+    Private Sub player_timer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles player_timer.Tick
 
         ' The length goes to play_time_box and the position to next_time_box. The layout puts the
         ' position on the left and the length on the right.
@@ -73,7 +73,7 @@ Public Class media_player
 
     End Sub
 
-    Private Sub video_play_ClickEvent(ByVal sender As System.Object, ByVal e As AxWMPLib._WMPOCXEvents_ClickEvent) Handles player.ClickEvent
+    Private Sub player_ClickEvent(ByVal sender As System.Object, ByVal e As AxWMPLib._WMPOCXEvents_ClickEvent) Handles player.ClickEvent
 
 
         ' When fil_file is 0, a click never enlarges the video.
@@ -87,7 +87,7 @@ Public Class media_player
 
     End Sub
 
-    Private Sub video_play_PlayStateChange(ByVal sender As System.Object, ByVal e As AxWMPLib._WMPOCXEvents_PlayStateChangeEvent) Handles player.PlayStateChange
+    Private Sub player_PlayStateChange(ByVal sender As System.Object, ByVal e As AxWMPLib._WMPOCXEvents_PlayStateChangeEvent) Handles player.PlayStateChange
 
 
         ' Any state change, including a pause or a track change, leaves full screen. Focus then
