@@ -1,5 +1,5 @@
 ''' <summary>
-''' The main menu's jobs, through the front end's own forms; X programs of this machine stand in
+''' What the main menu does, through the front end's own forms; X programs of this machine stand in
 ''' for navi (xclock, by class), the browser (xlogo, by class) and AUX2 (xcalc, by caption).
 ''' </summary>
 <Collection("desktop")>

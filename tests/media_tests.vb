@@ -1,6 +1,6 @@
 ''' <summary>
-''' The media player and media browser jobs, through the front end's own forms, on small WAV files
-''' and a playlist that the tests write.
+''' What the media player and media browser do, through the front end's own forms, on small WAV
+''' files and a playlist that the tests write.
 ''' </summary>
 <Collection("desktop")>
 Public Class media_tests

@@ -1,5 +1,5 @@
 ''' <summary>
-''' The jobs of the settings utility, through its own main_window.
+''' Loading and saving in the settings utility, through its own main_window.
 ''' </summary>
 <Collection("desktop")>
 Public Class settings_utility_tests
